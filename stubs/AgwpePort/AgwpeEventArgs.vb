@@ -69,17 +69,26 @@ Public Class AgwpeEventArgs
     End Function
 End Class
 
-''' <summary>The engine's ports, as "count;port 1;port 2;...".</summary>
-Public Class AgwpePortInfo
+''' <summary>An answer that the engine sends as text: ToString gives that text.</summary>
+Public MustInherit Class AgwpeTextData
     Private ReadOnly text As String
 
-    Friend Sub New(ByVal data As Byte())
+    Protected Sub New(ByVal data As Byte())
         text = AgwpeEventArgs.AsciiText(data, 0, data.Length)
     End Sub
 
     Public Overrides Function ToString() As String
         Return text
     End Function
+End Class
+
+''' <summary>The engine's ports, as "count;port 1;port 2;...".</summary>
+Public Class AgwpePortInfo
+    Inherits AgwpeTextData
+
+    Friend Sub New(ByVal data As Byte())
+        MyBase.New(data)
+    End Sub
 End Class
 
 ''' <summary>A radio port's settings, from the 12 bytes of the engine's answer.</summary>
@@ -112,30 +121,23 @@ End Class
 
 ''' <summary>A station heard on the radio port; Station is empty when the engine heard none.</summary>
 Public Class AgwpeStationsHeard
+    Inherits AgwpeTextData
+
     Public ReadOnly Property Station As String
-    Private ReadOnly text As String
 
     Friend Sub New(ByVal station As String, ByVal data As Byte())
+        MyBase.New(data)
         Me.Station = station
-        text = AgwpeEventArgs.AsciiText(data, 0, data.Length)
     End Sub
-
-    Public Overrides Function ToString() As String
-        Return text
-    End Function
 End Class
 
 ''' <summary>One of our own frames that the engine sent, as its monitor text.</summary>
 Public Class AgwpeAX25Data
-    Private ReadOnly text As String
+    Inherits AgwpeTextData
 
     Friend Sub New(ByVal data As Byte())
-        text = AgwpeEventArgs.AsciiText(data, 0, data.Length)
+        MyBase.New(data)
     End Sub
-
-    Public Overrides Function ToString() As String
-        Return text
-    End Function
 End Class
 
 ''' <summary>

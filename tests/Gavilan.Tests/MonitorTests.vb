@@ -99,6 +99,7 @@ Public Class MonitorTests
     Public Sub Detener_ClosesThePort()
         StartDecoding()
         Assert.True(Receive("N0CALL-1>APRS:>before"))
+        ' A second later, so that the stop click's log file has a name of its own.
         WaitFor(Function() False, 1)
         CType(form.Controls("Button1"), Button).PerformClick()
         Assert.Equal("Decodificar", Text("Button1"))
