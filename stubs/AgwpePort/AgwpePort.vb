@@ -77,7 +77,7 @@ Public Class AgwpePort
     Private Sub Read(ByVal tcp As TcpClient)
         Dim stream As NetworkStream = tcp.GetStream()
         Try
-            Do While tcp Is client
+            Do
                 Dim header As Byte() = ReadBytes(stream, 36)
                 Dim data As Byte() = ReadBytes(stream, CInt(BitConverter.ToUInt32(header, 28)))
                 If tcp Is client Then RaiseEvent FrameReceived(Me, New AgwpeEventArgs(header, data))
