@@ -80,7 +80,9 @@ Partial Public Class Monitor
 
                 'decodificador del formato APRS
 
-                If Mid(str, 6, 8) = "ZZ9ZZ-11" Then
+                ' Only a frame with all of the telemetry's separators is decoded; any other frame
+                ' of the callsign, such as a status or message frame, is only shown raw.
+                If Mid(str, 6, 8) = "ZZ9ZZ-11" AndAlso str Like "*/*[hH]*/*/*/*;*;*;*;*;*;*;*;*;*;*;*;*" Then
                     Dim SeparadorI As Integer
                     Label_distintivo.Text = Mid(str, 6, 8)
 
@@ -115,12 +117,12 @@ Partial Public Class Monitor
                     SeparadorF = InStr(SeparadorI, str, "/", CompareMethod.Text)   'busco el primer separador
                     Dim velocidad As Double
                     ' Val reads the leading number and gives 0 for an empty field. For example, 10
-                    ' becomes 16.093.
-                    velocidad = Val(Mid(str, SeparadorI + 1, SeparadorF - SeparadorI - 1)) * 1.6093
+                    ' knots become 18.52.
+                    velocidad = Val(Mid(str, SeparadorI, SeparadorF - SeparadorI)) * 1.852
                     Label_vel.Text = velocidad & " Km/h"
                     'altura
 
-                    SeparadorI = SeparadorF + 3
+                    SeparadorI = SeparadorF + 2
                     SeparadorF = InStr(SeparadorI, str, ";", CompareMethod.Text)   'busco el primer separador
                     Dim altura As Integer
                     ' Int drops the fraction, so 10000 becomes 3048 rather than 3048.0.
@@ -153,7 +155,8 @@ Partial Public Class Monitor
                     'densidad alimentacion
                     SeparadorI = InStr(SeparadorF, str, ";", CompareMethod.Text)   'busco el primer separador
                     SeparadorF = InStr(SeparadorI + 1, str, ";", CompareMethod.Text)   'busco el primer separador
-                    label9.Text = Mid(str, SeparadorI + 1, SeparadorF - SeparadorI - 1)
+                    Dim densidadSTR As String
+                    densidadSTR = Mid(str, SeparadorI + 1, SeparadorF - SeparadorI - 1)
 
                     '29 temp interna
                     SeparadorI = InStr(SeparadorF, str, ";", CompareMethod.Text)   'busco el primer separador
@@ -215,9 +218,8 @@ Partial Public Class Monitor
                     SeparadorF = InStr(SeparadorI + 1, str, ";", CompareMethod.Text)   'busco el primer separador
                     Label_GQ.Text = Mid(str, SeparadorI + 1, SeparadorF - SeparadorI - 1)
 
-                    ' This reads the field written into label9 by the step that follows the
-                    ' frame-number step, not the climb rate.
-                    If label9.Text = "G" Then
+                    ' The supply-density field picks the picture; label9 keeps the climb rate.
+                    If densidadSTR = "G" Then
                         pictureBox2.Visible = True
                         pictureBox1.Visible = False
                     Else

@@ -123,11 +123,14 @@ Public Class MonitorTests
     <Fact>
     Public Sub BalloonFrame_FillsTheLabels()
         StartDecoding()
+        ' A frame of the balloon without the telemetry's separators is shown raw and decodes nothing.
+        Assert.True(Receive("ZZ9ZZ-11>APRS:>Globo en vuelo"))
+        Assert.Equal("--------", Text("Label_distintivo"))
         Assert.True(Receive("ZZ9ZZ-11>APRS:" & Sample))
         Dim expected As New Dictionary(Of String, String) From {
             {"Label_distintivo", "ZZ9ZZ-11"}, {"Label_hora", "12:34:56"}, {"Label_lat", "3430.00S"},
-            {"Label_lon", "05830.00W"}, {"Label_curso", "090 G"}, {"Label_vel", 16.093 & " Km/h"},
-            {"Label_alt", "3048 M"}, {"Label_trama", "42"}, {"label9", "G"}, {"Label_tint", "25.1"},
+            {"Label_lon", "05830.00W"}, {"Label_curso", "090 G"}, {"Label_vel", 18.52 & " Km/h"},
+            {"Label_alt", "3048 M"}, {"Label_trama", "42"}, {"label9", "34 m/s"}, {"Label_tint", "25.1"},
             {"Label_text1", "-10.2"}, {"Label_hPa", "1013"}, {"label17", "45"}, {"label20", "1000"},
             {"Label_volt", "3.7"}, {"Label_GS", "A"}, {"Label_GN", "8"}, {"Label_GQ", "1"},
             {"Label_msg", "HOLA" & vbLf}}
@@ -137,11 +140,12 @@ Public Class MonitorTests
         Assert.True(form.Controls("pictureBox2").Visible)
         Assert.False(form.Controls("pictureBox1").Visible)
 
-        ' GPS status "0" reads V, and a label9 other than "G" shows the other picture.
-        Assert.True(Receive("ZZ9ZZ-11>APRS:/010203h3431.00S/05831.00WO180/005/A=020000;43;N;20.0;-30.0;500;30;900;3.6;0;4;0;CHAU"))
+        ' GPS status "0" reads V, a density other than "G" shows the other picture, and the climb
+        ' rate is the change from the last altitude over 90 s.
+        Assert.True(Receive("ZZ9ZZ-11>APRS:/010203h3431.00S/05831.00WO180/005/A=105000;43;N;20.0;-30.0;500;30;900;3.6;0;4;0;CHAU"))
         Assert.Equal("V", Text("Label_GS"))
-        Assert.Equal("N", Text("label9"))
-        Assert.Equal("6096 M", Text("Label_alt"))
+        Assert.Equal("32004 M", Text("Label_alt"))
+        Assert.Equal("322 m/s", Text("label9"))
         Assert.True(form.Controls("pictureBox1").Visible)
         Assert.False(form.Controls("pictureBox2").Visible)
     End Sub
