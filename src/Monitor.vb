@@ -6,7 +6,7 @@ Partial Public Class Monitor
     ''' Holds the altitude in meters from the previous decoded frame. It starts at 0, so the first
     ''' frame's climb rate is its whole altitude divided by 90.
     ''' </summary>
-    Dim mxs As Integer
+    Dim alturaAnterior As Integer
 
     Sub New()
         MyBase.New()
@@ -131,20 +131,20 @@ Partial Public Class Monitor
 
                     'vertical
                     Dim vert As Integer
-                    If altura >= mxs Then
+                    If altura >= alturaAnterior Then
                         ' Both branches give a value of zero or more, so the label shows only the
                         ' size of the change, never whether it went up or down. For example, 1200
                         ' m then 2100 m gives (2100 - 1200) / 90 = 10 m/s.
-                        vert = (altura - mxs) / 90
+                        vert = (altura - alturaAnterior) / 90
                         label9.Text = vert & " m/s"
                     Else
-                        vert = (mxs - altura) / 90
+                        vert = (alturaAnterior - altura) / 90
                         label9.Text = vert & " m/s"
                     End If
 
                     ' This must come after the climb-rate step so the next frame is compared with
                     ' this one.
-                    mxs = altura
+                    alturaAnterior = altura
 
 
                     'N° de trama
